@@ -12,6 +12,7 @@ Namespace ASP
     <Global.System.Runtime.CompilerServices.CompilerGlobalScopeAttribute()>
     Public Class admin_passwordresetportal_setupwizard_aspx
         Inherits Global.admin_passwordresetportal_setupwizard
+        Implements Global.System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
 
@@ -1631,7 +1632,6 @@ Namespace ASP
             Me.__BuildControlTree(Me)
             ' Registers the two file paths gathered in the constructor against this page instance.
             Me.AddWrappedFileDependencies(__fileDependencies)
-            Me.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
