@@ -75,6 +75,7 @@ Public Class SetupWizardTests
     Public Sub SaveStoresTheDomainAndGivesTheRoles()
         Dim page As New Browser()
         Dim domains As Integer = StoreRows("SELECT ADDomainID FROM ADDomains").Count
+        StoreRows("DELETE FROM PasswordResetPortalRoles")
         page.Post("UserName", PrivilegedUser, "Password", PrivilegedPassword, "DomainControllers", "dc1.corpdomain.example",
                   "EventLogPrivUserName", "corpdomain\svc-eventlog", "EventLogPrivPassword", "Event-Log-2026!", "__EVENTTARGET", "SaveButton")
 
