@@ -28,6 +28,10 @@ Public Class Browser
         For Each input As String In Inputs().Where(Function(tag) {"hidden", "text", "password"}.Contains(Attribute(tag, "type")))
             fields(Attribute(input, "name")) = Attribute(input, "value")
         Next
+        ' A textarea posts the text between its tags, less the one line break that may open it.
+        For Each area As Match In Regex.Matches(Html, "<textarea( [^>]*)>(?:\r?\n)?([^<]*)</textarea>")
+            fields(Attribute(area.Groups(1).Value, "name")) = WebUtility.HtmlDecode(area.Groups(2).Value)
+        Next
         For index As Integer = 0 To changes.Length - 1 Step 2
             fields(changes(index)) = changes(index + 1)
         Next

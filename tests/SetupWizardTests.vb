@@ -76,14 +76,15 @@ Public Class SetupWizardTests
         Dim page As New Browser()
         Dim domains As Integer = StoreRows("SELECT ADDomainID FROM ADDomains").Count
         StoreRows("DELETE FROM PasswordResetPortalRoles")
-        page.Post("UserName", PrivilegedUser, "Password", PrivilegedPassword, "DomainControllers", "dc1.corpdomain.example",
-                  "EventLogPrivUserName", "corpdomain\svc-eventlog", "EventLogPrivPassword", "Event-Log-2026!", "__EVENTTARGET", "SaveButton")
+        Dim domainControllers As String = "dc1.corpdomain.example" & vbCrLf & "dc2.corpdomain.example"
+        page.Click("CheckPasswordButton1", "UserName", PrivilegedUser, "Password", PrivilegedPassword, "DomainControllers", domainControllers)
+        page.Post("EventLogPrivUserName", "corpdomain\svc-eventlog", "EventLogPrivPassword", "Event-Log-2026!", "__EVENTTARGET", "SaveButton")
 
         Assert.Equal(HttpStatusCode.Redirect, page.Status)
         Assert.Equal("/admin/passwordresetportal/setupcomplete.aspx", page.Location)
         Dim stored As List(Of String) = StoreRows("SELECT ADDomainNetBIOS, ADDomainLDAP, FQDN, UserName, Password, DomainControllers, EventLogPrivUserName, EventLogPrivPassword, DomainControllerFQDN FROM ADDomains ORDER BY ADDomainID")
         Assert.Equal(domains + 1, stored.Count)
-        Assert.Equal("corpdomain|DC=corpdomain,DC=example|corpdomain.example|corpdomain\svc-pwreset|Reset-Portal-2026!|dc1.corpdomain.example|corpdomain\svc-eventlog|Event-Log-2026!|", stored.Last())
+        Assert.Equal("corpdomain|DC=corpdomain,DC=example|corpdomain.example|corpdomain\svc-pwreset|Reset-Portal-2026!|" & domainControllers & "|corpdomain\svc-eventlog|Event-Log-2026!|", stored.Last())
         Assert.Contains("corpdomain\jsmith", StoreRows("SELECT UserID FROM PasswordResetPortalRoles"))
         page.Open(page.Location)
         Assert.Equal(HttpStatusCode.OK, page.Status)

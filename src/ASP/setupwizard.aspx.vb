@@ -1634,6 +1634,12 @@ Namespace ASP
             Me.AddWrappedFileDependencies(__fileDependencies)
         End Sub
 
+        ' Mono indents the line break that opens a multi-line TextBox by the nesting of its panels,
+        ' so the box would gain tabs at each postback. An empty indent writes it as IIS does.
+        Protected Overrides Function CreateHtmlTextWriter(ByVal tw As Global.System.IO.TextWriter) As HtmlTextWriter
+            Return New HtmlTextWriter(tw, String.Empty)
+        End Function
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
         Public Overrides Function GetTypeHashCode() As Integer
             ' ASP.NET mixes this value into view-state validation, so view state saved by a page
