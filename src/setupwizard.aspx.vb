@@ -230,12 +230,19 @@ Partial Class admin_passwordresetportal_setupwizard
             ' Response.Redirect ends the request, so no code after it in this handler runs.
             Response.Redirect("/admin/passwordresetportal/setupcomplete.aspx")
         Else
-            ' Any exception from the check lands here, including a UserName with no backslash. The
-            ' message still blames SSL.
-            RadAjaxManager1.Alert("It appears your domain is not configured to allow LDAP connections over SSL (Port 636), or possibly the SSL Certificate for this domain is not trusted. This is required so the Password Reset Portal can perform password resets for user's accounts. Please refer to the Password Reset Portal Install Guide for information on how to configure a Certificate Authority in your domain, which enables LDAP over SSL.")
+            ' A UserName with no backslash, or credentials the domain rejects, is not an SSL fault.
+            Dim bindFailure As DirectoryServices.Protocols.LdapException = TryCast(CheckFailure, DirectoryServices.Protocols.LdapException)
+            If TypeOf CheckFailure Is IndexOutOfRangeException OrElse (bindFailure IsNot Nothing AndAlso bindFailure.ErrorCode = 49) Then
+                RadAjaxManager1.Alert("Domain or Account not found, or UserName/Password do not match.")
+            Else
+                RadAjaxManager1.Alert("It appears your domain is not configured to allow LDAP connections over SSL (Port 636), or possibly the SSL Certificate for this domain is not trusted. This is required so the Password Reset Portal can perform password resets for user's accounts. Please refer to the Password Reset Portal Install Guide for information on how to configure a Certificate Authority in your domain, which enables LDAP over SSL.")
+            End If
         End If
 
     End Sub
+
+    ' Why the last Check_AD_SSL_LDAP failed, so that Save can name the cause.
+    Private CheckFailure As Exception
 
     Public Function Check_AD_SSL_LDAP() As Boolean
 
@@ -276,6 +283,7 @@ Partial Class admin_passwordresetportal_setupwizard
             End Using
 
         Catch ex As Exception
+            CheckFailure = ex
             bStatus = False
         End Try
 

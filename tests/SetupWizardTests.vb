@@ -152,18 +152,19 @@ Public Class SetupWizardTests
         Assert.Equal("/admin/passwordresetportal/setupcomplete.aspx", page.Location)
     End Sub
 
-    ' A wrong password, no directory answering, and a server that its certificate does not name.
+    ' A wrong password is named as such; no directory answering, and a server that its certificate
+    ' does not name, are SSL faults.
     <Theory>
-    <InlineData("Wrong-Password-1", "")>
-    <InlineData(PrivilegedPassword, "nodc.invalid")>
-    <InlineData(PrivilegedPassword, "localhost")>
-    Public Sub FailedSaveAlertsAndStoresNothing(ByVal password As String, ByVal domainController As String)
+    <InlineData("Wrong-Password-1", "", NoMatch)>
+    <InlineData(PrivilegedPassword, "nodc.invalid", LdapsAlert)>
+    <InlineData(PrivilegedPassword, "localhost", LdapsAlert)>
+    Public Sub FailedSaveAlertsAndStoresNothing(ByVal password As String, ByVal domainController As String, ByVal alert As String)
         Dim page As New Browser()
         Dim domains As Integer = StoreRows("SELECT ADDomainID FROM ADDomains").Count
         page.Post("UserName", PrivilegedUser, "Password", password, "DomainControllerFQDN", domainController, "__EVENTTARGET", "SaveButton")
 
         Assert.Equal(HttpStatusCode.OK, page.Status)
-        Assert.Contains(LdapsAlert, page.Html)
+        Assert.Contains(alert, page.Html)
         Assert.Equal(domains, StoreRows("SELECT ADDomainID FROM ADDomains").Count)
     End Sub
 

@@ -197,8 +197,23 @@ Namespace System.DirectoryServices.Protocols
         Public Property ProtocolVersion As Integer = 3
     End Class
 
+    ' What Bind throws, with the LDAP result code as its ErrorCode.
+    Public Class LdapException
+        Inherits Exception
+
+        Public Sub New(ByVal errorCode As Integer, ByVal message As String)
+            MyBase.New(message)
+            Me.ErrorCode = errorCode
+        End Sub
+
+        Public ReadOnly Property ErrorCode As Integer
+    End Class
+
     Public Class LdapConnection
         Implements IDisposable
+
+        Private Const InvalidCredentials As Integer = 49
+        Private Const ServerDown As Integer = 81
 
         Private ReadOnly _server As String
         Private _connection As Novell.Directory.Ldap.LdapConnection
@@ -211,16 +226,22 @@ Namespace System.DirectoryServices.Protocols
         Public ReadOnly Property SessionOptions As New LdapSessionOptions
         Public Property AuthType As AuthType = AuthType.Negotiate
 
-        ' Connects and binds as DOMAIN\user. A refused connection, certificate or bind throws, and
-        ' so does an empty password, which Negotiate refuses but a simple bind would take for an
-        ' anonymous one.
+        ' Connects and binds as DOMAIN\user. Rejected credentials throw ErrorCode 49, and so does an
+        ' empty password, which Negotiate refuses but a simple bind would take for an anonymous one.
+        ' A refused connection or certificate throws ErrorCode 81.
         Public Sub Bind(ByVal credential As NetworkCredential)
             Dim hostAndPort() As String = Split(_server, ":")
             _connection = New Novell.Directory.Ldap.LdapConnection()
             _connection.SecureSocketLayer = SessionOptions.SecureSocketLayer
-            _connection.Connect(hostAndPort(0), If(hostAndPort.Length > 1, CInt(hostAndPort(1)), 389))
-            If credential.Password = "" Then Throw New LdapException("Invalid Credentials", LdapException.INVALID_CREDENTIALS, "")
-            _connection.Bind(SessionOptions.ProtocolVersion, credential.Domain & "\" & credential.UserName, credential.Password)
+            Try
+                _connection.Connect(hostAndPort(0), If(hostAndPort.Length > 1, CInt(hostAndPort(1)), 389))
+                If credential.Password = "" Then Throw New Novell.Directory.Ldap.LdapException("Invalid Credentials", InvalidCredentials, "")
+                _connection.Bind(SessionOptions.ProtocolVersion, credential.Domain & "\" & credential.UserName, credential.Password)
+            Catch ex As Novell.Directory.Ldap.LdapException When ex.ResultCode = InvalidCredentials
+                Throw New LdapException(InvalidCredentials, "The supplied credential is invalid.")
+            Catch ex As Exception
+                Throw New LdapException(ServerDown, "The LDAP server is unavailable.")
+            End Try
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
