@@ -55,11 +55,11 @@ Partial Class admin_passwordresetportal_setupwizard
             If AuthenticateAccount1() Then
                 CheckPasswordButton1.ImageUrl = "~/images/checkpassword_ok.png"
                 Dim sMessage As String = "ShowVerifyStatus1('UserName and Password matches');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage, True)
             Else
                 CheckPasswordButton1.ImageUrl = "~/images/checkpassword_error.png"
                 Dim sMessage As String = "ShowVerifyStatus1('Domain or Account not found, or UserName/Password do not match.');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage, True)
             End If
         End If
 
@@ -74,11 +74,11 @@ Partial Class admin_passwordresetportal_setupwizard
             If AuthenticateAccount2() Then
                 CheckPasswordButton2.ImageUrl = "~/images/checkpassword_ok.png"
                 Dim sMessage As String = "ShowVerifyStatus2('UserName and Password matches');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage, True)
             Else
                 CheckPasswordButton2.ImageUrl = "~/images/checkpassword_error.png"
                 Dim sMessage As String = "ShowVerifyStatus2('Domain or Account not found, or UserName/Password do not match.');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "ShowMessage", sMessage, True)
             End If
         End If
 
@@ -141,7 +141,7 @@ Partial Class admin_passwordresetportal_setupwizard
             Finally
 
                 If Not entry Is Nothing Then
-                    DirectCast(entry, IDisposable).Dispose()
+                    entry.Dispose()
                 End If
 
             End Try
@@ -203,7 +203,7 @@ Partial Class admin_passwordresetportal_setupwizard
             Finally
 
                 If Not entry Is Nothing Then
-                    DirectCast(entry, IDisposable).Dispose()
+                    entry.Dispose()
                 End If
 
             End Try
