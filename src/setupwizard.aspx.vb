@@ -86,8 +86,6 @@ Partial Class admin_passwordresetportal_setupwizard
 
     Public Function AuthenticateAccount1() As Boolean
 
-        Dim DomainControllers As String = ""
-        Dim bValid As Boolean = False
         Dim bAuthenticated As Boolean = False
         Dim entry As DirectoryServices.DirectoryEntry
         Dim userSearchResult As DirectoryServices.SearchResult
@@ -158,8 +156,6 @@ Partial Class admin_passwordresetportal_setupwizard
 
     Public Function AuthenticateAccount2() As Boolean
 
-        Dim DomainControllers As String = ""
-        Dim bValid As Boolean = False
         Dim bAuthenticated As Boolean = False
         Dim entry As DirectoryServices.DirectoryEntry
         Dim userSearchResult As DirectoryServices.SearchResult
