@@ -252,11 +252,7 @@ Partial Class admin_passwordresetportal_setupwizard
                 ldapServerFQDN = DomainControllerFQDN.Text & ":636"
             End If
 
-            Dim logonUserName As String = ""
-            Dim securePassword As Security.SecureString = Nothing
-
-            logonUserName = UserName.Text
-            securePassword = Passwordstate.Common.ConvertToSecureString(Password.Text)
+            Dim securePassword As Security.SecureString = Passwordstate.Common.ConvertToSecureString(Password.Text)
 
             Using ldapConnection As New DirectoryServices.Protocols.LdapConnection(ldapServerFQDN)
 
@@ -265,7 +261,7 @@ Partial Class admin_passwordresetportal_setupwizard
                 ldapConnection.SessionOptions.SecureSocketLayer = True
                 ldapConnection.AuthType = DirectoryServices.Protocols.AuthType.Negotiate
 
-                Dim LogonNamespace() As String = logonUserName.ToString.Split("\"c)
+                Dim LogonNamespace() As String = UserName.Text.Split("\"c)
                 Dim domain As String = LogonNamespace(0)
                 Dim login As String = LogonNamespace(1)
 
